@@ -53,7 +53,7 @@ Partial Public Class admin_passwordresetportal_systemsettings_default_aspx
         End If
     End Function
 
-    Private Sub __PageInspector_SetTraceData(parameters As Object())
+    Private Sub __PageInspector_SetTraceData(ParamArray parameters As Object())
         If __PageInspector_SetTraceDataMethod IsNot Nothing Then
             __PageInspector_SetTraceDataMethod.Invoke(Nothing, parameters)
         End If
