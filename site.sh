@@ -2,10 +2,11 @@
 # Builds the System Settings page and serves src/ with Mono's ASP.NET (fastcgi-mono-server4) behind nginx
 # on 127.0.0.1.
 #   ./site.sh        serve until Ctrl+C, on port $PORT (8080 unless told otherwise)
-#   ./site.sh test   serve a copy of the site, with its own settings store, and run the tests against it
+#   ./site.sh test   serve a copy of the site, with a store of its own, on port $PORT (8090 unless told
+#                    otherwise) and run the tests against it
 set -euo pipefail
 cd "$(dirname "$0")"
-PORT=${PORT:-8080}
+if [ "${1:-}" = test ]; then PORT=${PORT:-8090}; else PORT=${PORT:-8080}; fi
 run=$(mktemp -d)
 chmod 755 "$run"
 trap 'kill $(jobs -p) 2>/dev/null; wait; rm -rf "$run"' EXIT
@@ -15,6 +16,7 @@ root=$PWD/src
 if [ "${1:-}" = test ]; then
     cp -r src "$run/site"
     root=$run/site
+    rm -f "$root"/App_Data/*.xml "$root"/images/logos/*
 fi
 
 cat > "$run/nginx.conf" <<NGINX
