@@ -3,7 +3,6 @@
 ' Content on the server.
 Imports System.Collections.ObjectModel
 Imports System.Collections.Specialized
-Imports System.Web
 Imports System.Web.UI
 Imports System.Web.UI.WebControls
 
