@@ -3,6 +3,8 @@ Imports System.Text.RegularExpressions
 Imports System.Xml.Linq
 Imports AngleSharp.Dom
 Imports AngleSharp.Html.Dom
+Imports OpenQA.Selenium
+Imports OpenQA.Selenium.Chrome
 Imports Xunit
 
 ' The tests share the site's one settings store, so they run one at a time.
@@ -52,7 +54,7 @@ Public Class SystemSettingsTests
         ' The page's string resource: its client script, around the values the page writes into it.
         Dim script = String.Join(vbLf, visit.Page.Scripts.Select(Function(s) s.Text))
         Assert.Contains("var imageGallery = $find('RadImageGallery1');", script)
-        Assert.Contains("document.getElementById('BrandingImageIndex').value = args.get_newIndex();", script)
+        Assert.Contains("return document.getElementById('BrandingImageIndex');", script)
         Assert.Contains("$find('RadAjaxManager1').ajaxRequest(fileName);", script)
         For Each name In {"checkPageValid", "restoreButton1Pressed", "onFileSelected", "onFileUploaded1", "onUploadFailed", "OnFileUploadRemoved1", "imageNavigate", "pageLoad"}
             Assert.Contains("function " & name & "(", script)
@@ -294,5 +296,80 @@ Public Class SystemSettingsTests
         Assert.Equal("green.png", StoredSetting("BackgroundImage"))
         Dim reopened = Await PageVisit.OpenAsync()
         Assert.Contains("var backgroundImage = 'green.png';", String.Join(vbLf, reopened.Page.Scripts.Select(Function(s) s.Text)))
+    End Function
+
+    ' In a browser: the page's script keeps the image chosen through a post that comes before Save.
+    <Fact>
+    Public Async Function ChosenBackgroundImageStaysChosenThroughAnotherPost() As Task
+        Dim saved = Await OpenValidAsync()
+        saved.Input("BrandingImageIndex").Value = "0"
+        Await saved.PostAsync("SaveButton")
+        Using browser = OpenBrowser()
+            browser.Navigate().GoToUrl(PageVisit.Url)
+            browser.FindElement(By.LinkText("Branding")).Click()
+            browser.FindElement(By.CssSelector("#RadImageGallery1 img[alt='green.png']")).Click()
+
+            Dim scheme = browser.FindElement(By.Id("CSSFile"))
+            scheme.FindElement(By.CssSelector("option[value='pink.css']")).Click()
+            Await AwaitPostAsync(scheme)
+            Dim save = browser.FindElement(By.Id("SaveButton"))
+            save.Click()
+            Await AwaitPostAsync(save)
+        End Using
+
+        Assert.Equal("green.png", StoredSetting("BackgroundImage"))
+    End Function
+
+    ' In a browser: Save's check shows the summary's message box and posts nothing, and leaves no block on
+    ' the next post.
+    <Fact>
+    Public Async Function SaveWithARequiredFieldEmptyShowsTheMessageAndLetsTheNextPostThrough() As Task
+        Dim saved = Await OpenValidAsync()
+        Await saved.PostAsync("SaveButton")
+        Dim stored = File.ReadAllText(PageVisit.SettingsFile)
+        Using browser = OpenBrowser()
+            browser.Navigate().GoToUrl(PageVisit.Url)
+            browser.FindElement(By.LinkText("Miscellaneous")).Click()
+            browser.FindElement(By.Id("BruteForceAttempts")).Clear()
+
+            browser.FindElement(By.Id("SaveButton")).Click()
+            Dim message = Await AwaitAlertAsync(browser)
+            Assert.Contains("Brute Force Attempts authentiation is a required field", message.Text)
+            message.Accept()
+            browser.FindElement(By.LinkText("Branding")).Click()
+            browser.FindElement(By.Id("PreviewMobileButton")).Click()
+
+            Assert.StartsWith("Please enter the URL of the Password Reset Portal", (Await AwaitAlertAsync(browser)).Text)
+        End Using
+        Assert.Equal(stored, File.ReadAllText(PageVisit.SettingsFile))
+    End Function
+
+    Private Shared Function OpenBrowser() As ChromeDriver
+        Dim options As New ChromeOptions With {.BinaryLocation = "/usr/bin/chromium"}
+        options.AddArguments("--headless", "--no-sandbox", "--disable-gpu", "--disable-background-networking", "--disable-component-update", "--disable-sync")
+        Return New ChromeDriver(ChromeDriverService.CreateDefaultService("/usr/bin", "chromedriver"), options)
+    End Function
+
+    Private Shared Async Function AwaitAlertAsync(browser As ChromeDriver) As Task(Of IAlert)
+        For attempt = 1 To 100
+            Try
+                Return browser.SwitchTo().Alert()
+            Catch ex As NoAlertPresentException
+            End Try
+            Await Task.Delay(100)
+        Next
+        Return browser.SwitchTo().Alert()
+    End Function
+
+    ' A post is over once the page it left has gone.
+    Private Shared Async Function AwaitPostAsync(element As IWebElement) As Task
+        For attempt = 1 To 100
+            Try
+                Dim unused = element.Enabled
+            Catch ex As StaleElementReferenceException
+                Return
+            End Try
+            Await Task.Delay(100)
+        Next
     End Function
 End Class
