@@ -31,7 +31,7 @@ Partial Public Class admin_passwordresetportal_systemsettings_default_aspx
         Dim __ctrl4 As System.Web.UI.HtmlControls.HtmlForm
         Dim __ctrl5 As System.Web.UI.LiteralControl
 
-        Dim parser As System.Web.UI.IParserAccessor = CType(__ctrl, System.Web.UI.IParserAccessor)
+        Dim parser As System.Web.UI.IParserAccessor = __ctrl
 
         ' Parsed children render in the order added: leading text, head, text, form, then the
         ' closing body and html tags.

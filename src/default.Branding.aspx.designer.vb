@@ -81,7 +81,7 @@ Namespace ASP
             __ctrl.CssClass = "stLink2"
             __ctrl.CausesValidation = False
             Dim __ctrl1 As Global.System.Web.UI.LiteralControl = Me.__BuildControl__control165()
-            Dim __parser As Global.System.Web.UI.IParserAccessor = CType(__ctrl, Global.System.Web.UI.IParserAccessor)
+            Dim __parser As Global.System.Web.UI.IParserAccessor = __ctrl
             __parser.AddParsedSubObject(__ctrl1)
             Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 31041, 131, False})
             Return __ctrl
@@ -110,7 +110,7 @@ Namespace ASP
             __ctrl.CssClass = "stLink2"
             __ctrl.CausesValidation = False
             Dim __ctrl1 As Global.System.Web.UI.LiteralControl = Me.__BuildControl__control167()
-            Dim __parser As Global.System.Web.UI.IParserAccessor = CType(__ctrl, Global.System.Web.UI.IParserAccessor)
+            Dim __parser As Global.System.Web.UI.IParserAccessor = __ctrl
             __parser.AddParsedSubObject(__ctrl1)
             Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 31178, 133, False})
             Return __ctrl
@@ -174,7 +174,7 @@ Namespace ASP
             Dim __ctrl1 As Global.System.Web.UI.LiteralControl = Me.__BuildControl__control169()
             Dim __ctrl2 As Global.System.Web.UI.HtmlControls.HtmlImage
             Dim __ctrl3 As Global.System.Web.UI.LiteralControl
-            Dim __parser As Global.System.Web.UI.IParserAccessor = CType(__ctrl, Global.System.Web.UI.IParserAccessor)
+            Dim __parser As Global.System.Web.UI.IParserAccessor = __ctrl
             __parser.AddParsedSubObject(__ctrl1)
             __ctrl2 = Me.__BuildControlPasswordstateLogo()
             __parser.AddParsedSubObject(__ctrl2)
@@ -315,7 +315,7 @@ Namespace ASP
             Dim __ctrl1 As Global.System.Web.UI.LiteralControl = Me.__BuildControl__control175()
             Dim __ctrl2 As Global.Telerik.Web.UI.RadImageGallery
             Dim __ctrl3 As Global.System.Web.UI.LiteralControl
-            Dim __parser As Global.System.Web.UI.IParserAccessor = CType(__ctrl, Global.System.Web.UI.IParserAccessor)
+            Dim __parser As Global.System.Web.UI.IParserAccessor = __ctrl
             __parser.AddParsedSubObject(__ctrl1)
             __ctrl2 = Me.__BuildControlRadImageGallery1()
             __parser.AddParsedSubObject(__ctrl2)
@@ -359,7 +359,7 @@ Namespace ASP
             Dim __ctrl7 As Global.System.Web.UI.LiteralControl
             Dim __ctrl8 As Global.System.Web.UI.HtmlControls.HtmlGenericControl
             Dim __ctrl9 As Global.System.Web.UI.LiteralControl
-            Dim __parser As Global.System.Web.UI.IParserAccessor = CType(__ctrl, Global.System.Web.UI.IParserAccessor)
+            Dim __parser As Global.System.Web.UI.IParserAccessor = __ctrl
             __parser.AddParsedSubObject(__ctrl1)
             __ctrl2 = Me.__BuildControlCSSFile()
             __parser.AddParsedSubObject(__ctrl2)
@@ -430,7 +430,7 @@ Namespace ASP
         <System.Diagnostics.DebuggerNonUserCode>
         Private Sub __BuildControl__control183(ByVal __ctrl As Global.Telerik.Web.UI.EditorToolGroupCollection)
             Dim __ctrl1 As Global.Telerik.Web.UI.EditorToolGroup = Me.__BuildControl__control184()
-            CType(__ctrl, Global.Telerik.Web.StronglyTypedStateManagedCollection(Of Global.Telerik.Web.UI.EditorToolGroup)).Add(__ctrl1)
+            __ctrl.Add(__ctrl1)
         End Sub
 
         <System.Diagnostics.DebuggerNonUserCode>
@@ -443,7 +443,7 @@ Namespace ASP
         <System.Diagnostics.DebuggerNonUserCode>
         Private Sub __BuildControl__control185(ByVal __ctrl As Global.Telerik.Web.UI.EditorCssFileCollection)
             Dim __ctrl1 As Global.Telerik.Web.UI.EditorCssFile = Me.__BuildControl__control186()
-            CType(__ctrl, Global.Telerik.Web.StronglyTypedStateManagedCollection(Of Global.Telerik.Web.UI.EditorCssFile)).Add(__ctrl1)
+            __ctrl.Add(__ctrl1)
         End Sub
 
     End Class

@@ -184,7 +184,7 @@ Partial Public Class admin_passwordresetportal_systemsettings_default_aspx
         Dim __ctrl5 As Global.System.Web.UI.LiteralControl
         Dim __ctrl6 As Global.Telerik.Web.UI.RadEditor
         Dim __ctrl7 As Global.System.Web.UI.LiteralControl
-        Dim __parser As Global.System.Web.UI.IParserAccessor = CType(__ctrl, Global.System.Web.UI.IParserAccessor)
+        Dim __parser As Global.System.Web.UI.IParserAccessor = __ctrl
         __parser.AddParsedSubObject(__ctrl1)
         __ctrl2 = Me.__BuildControlEnrollmentError()
         __parser.AddParsedSubObject(__ctrl2)

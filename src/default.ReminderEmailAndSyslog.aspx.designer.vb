@@ -252,7 +252,7 @@ Partial Public Class admin_passwordresetportal_systemsettings_default_aspx
         __ctrl.ToolbarMode = CType(1,Telerik.Web.UI.EditorToolbarMode)
         __ctrl.StripFormattingOnPaste = CType(512,Telerik.Web.UI.EditorStripFormattingOptions)
         __ctrl.EditModes = CType(System.Enum.ToObject(GetType(Telerik.Web.UI.EditModes), 5),Telerik.Web.UI.EditModes)
-        __ctrl.ContentFilters = CType(System.Enum.ToObject(GetType(Telerik.Web.UI.EditorFilters), 98947),Telerik.Web.UI.EditorFilters)
+        __ctrl.ContentFilters = CType(98947,Telerik.Web.UI.EditorFilters)
         CType(__ctrl,System.Web.UI.IAttributeAccessor).SetAttribute("style", "padding: 0px; margin: 0px;")
         Me.__BuildControl__control264(__ctrl.Tools)
         Me.__BuildControl__control266(__ctrl.CssFiles)
@@ -264,7 +264,7 @@ Partial Public Class admin_passwordresetportal_systemsettings_default_aspx
     Private Sub __BuildControl__control264(ByVal __ctrl As Telerik.Web.UI.EditorToolGroupCollection)
         Dim ctrl As Telerik.Web.UI.EditorToolGroup
         ctrl = Me.__BuildControl__control265
-        CType(__ctrl,Telerik.Web.StronglyTypedStateManagedCollection(Of Telerik.Web.UI.EditorToolGroup)).Add(ctrl)
+        __ctrl.Add(ctrl)
     End Sub
     
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
@@ -278,7 +278,7 @@ Partial Public Class admin_passwordresetportal_systemsettings_default_aspx
     Private Sub __BuildControl__control266(ByVal __ctrl As Telerik.Web.UI.EditorCssFileCollection)
         Dim ctrl As Telerik.Web.UI.EditorCssFile
         ctrl = Me.__BuildControl__control267
-        CType(__ctrl,Telerik.Web.StronglyTypedStateManagedCollection(Of Telerik.Web.UI.EditorCssFile)).Add(ctrl)
+        __ctrl.Add(ctrl)
     End Sub
     
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _

@@ -14,7 +14,7 @@ Partial Public Class admin_passwordresetportal_systemsettings_default_aspx
         Dim __ctrl0 As Global.Telerik.Web.UI.RadComboBoxItem
         __ctrl0 = New Global.Telerik.Web.UI.RadComboBoxItem
 
-        CType(__ctrl0, Global.System.Web.UI.Control).ApplyStyleSheetSkin(CType(Me, System.Web.UI.Page))
+        __ctrl0.ApplyStyleSheetSkin(Me)
 
         __ctrl0.Text = "14 Hours"
 
@@ -38,7 +38,7 @@ Partial Public Class admin_passwordresetportal_systemsettings_default_aspx
         Dim __ctrl0 As Global.Telerik.Web.UI.RadComboBoxItem
         __ctrl0 = New Global.Telerik.Web.UI.RadComboBoxItem
 
-        CType(__ctrl0, Global.System.Web.UI.Control).ApplyStyleSheetSkin(CType(Me, System.Web.UI.Page))
+        __ctrl0.ApplyStyleSheetSkin(Me)
 
         __ctrl0.Text = "15 Hours"
 
@@ -62,7 +62,7 @@ Partial Public Class admin_passwordresetportal_systemsettings_default_aspx
         Dim __ctrl0 As Global.Telerik.Web.UI.RadComboBoxItem
         __ctrl0 = New Global.Telerik.Web.UI.RadComboBoxItem
 
-        CType(__ctrl0, Global.System.Web.UI.Control).ApplyStyleSheetSkin(CType(Me, System.Web.UI.Page))
+        __ctrl0.ApplyStyleSheetSkin(Me)
 
         __ctrl0.Text = "16 Hours"
 
@@ -86,7 +86,7 @@ Partial Public Class admin_passwordresetportal_systemsettings_default_aspx
         Dim __ctrl0 As Global.Telerik.Web.UI.RadComboBoxItem
         __ctrl0 = New Global.Telerik.Web.UI.RadComboBoxItem
 
-        CType(__ctrl0, Global.System.Web.UI.Control).ApplyStyleSheetSkin(CType(Me, System.Web.UI.Page))
+        __ctrl0.ApplyStyleSheetSkin(Me)
 
         __ctrl0.Text = "17 Hours"
 
@@ -110,7 +110,7 @@ Partial Public Class admin_passwordresetportal_systemsettings_default_aspx
         Dim __ctrl0 As Global.Telerik.Web.UI.RadComboBoxItem
         __ctrl0 = New Global.Telerik.Web.UI.RadComboBoxItem
 
-        CType(__ctrl0, Global.System.Web.UI.Control).ApplyStyleSheetSkin(CType(Me, System.Web.UI.Page))
+        __ctrl0.ApplyStyleSheetSkin(Me)
 
         __ctrl0.Text = "18 Hours"
 
@@ -134,7 +134,7 @@ Partial Public Class admin_passwordresetportal_systemsettings_default_aspx
         Dim __ctrl0 As Global.Telerik.Web.UI.RadComboBoxItem
         __ctrl0 = New Global.Telerik.Web.UI.RadComboBoxItem
 
-        CType(__ctrl0, Global.System.Web.UI.Control).ApplyStyleSheetSkin(CType(Me, System.Web.UI.Page))
+        __ctrl0.ApplyStyleSheetSkin(Me)
 
         __ctrl0.Text = "19 Hours"
 
@@ -158,7 +158,7 @@ Partial Public Class admin_passwordresetportal_systemsettings_default_aspx
         Dim __ctrl0 As Global.Telerik.Web.UI.RadComboBoxItem
         __ctrl0 = New Global.Telerik.Web.UI.RadComboBoxItem
 
-        CType(__ctrl0, Global.System.Web.UI.Control).ApplyStyleSheetSkin(CType(Me, System.Web.UI.Page))
+        __ctrl0.ApplyStyleSheetSkin(Me)
 
         __ctrl0.Text = "20 Hours"
 
@@ -182,7 +182,7 @@ Partial Public Class admin_passwordresetportal_systemsettings_default_aspx
         Dim __ctrl0 As Global.Telerik.Web.UI.RadComboBoxItem
         __ctrl0 = New Global.Telerik.Web.UI.RadComboBoxItem
 
-        CType(__ctrl0, Global.System.Web.UI.Control).ApplyStyleSheetSkin(CType(Me, System.Web.UI.Page))
+        __ctrl0.ApplyStyleSheetSkin(Me)
 
         __ctrl0.Text = "21 Hours"
 
@@ -206,7 +206,7 @@ Partial Public Class admin_passwordresetportal_systemsettings_default_aspx
         Dim __ctrl0 As Global.Telerik.Web.UI.RadComboBoxItem
         __ctrl0 = New Global.Telerik.Web.UI.RadComboBoxItem
 
-        CType(__ctrl0, Global.System.Web.UI.Control).ApplyStyleSheetSkin(CType(Me, System.Web.UI.Page))
+        __ctrl0.ApplyStyleSheetSkin(Me)
 
         __ctrl0.Text = "22 Hours"
 
@@ -230,7 +230,7 @@ Partial Public Class admin_passwordresetportal_systemsettings_default_aspx
         Dim __ctrl0 As Global.Telerik.Web.UI.RadComboBoxItem
         __ctrl0 = New Global.Telerik.Web.UI.RadComboBoxItem
 
-        CType(__ctrl0, Global.System.Web.UI.Control).ApplyStyleSheetSkin(CType(Me, System.Web.UI.Page))
+        __ctrl0.ApplyStyleSheetSkin(Me)
 
         __ctrl0.Text = "23 Hours"
 
@@ -254,7 +254,7 @@ Partial Public Class admin_passwordresetportal_systemsettings_default_aspx
         Dim __ctrl0 As Global.Telerik.Web.UI.RadComboBoxItem
         __ctrl0 = New Global.Telerik.Web.UI.RadComboBoxItem
 
-        CType(__ctrl0, Global.System.Web.UI.Control).ApplyStyleSheetSkin(CType(Me, System.Web.UI.Page))
+        __ctrl0.ApplyStyleSheetSkin(Me)
 
         __ctrl0.Text = "24 Hours"
 
@@ -470,7 +470,7 @@ Partial Public Class admin_passwordresetportal_systemsettings_default_aspx
         __ctrl = New Global.Telerik.Web.UI.RadComboBox
 
         Me.ADSyncInterval = __ctrl
-        __ctrl.ApplyStyleSheetSkin(CType(Me, System.Web.UI.Page))
+        __ctrl.ApplyStyleSheetSkin(Me)
 
         __ctrl.ID = "ADSyncInterval"
 
@@ -521,7 +521,7 @@ Partial Public Class admin_passwordresetportal_systemsettings_default_aspx
         __ctrl = New Global.Telerik.Web.UI.RadPageView
 
         Me.ActiveDirectoryOptionsPage = __ctrl
-        __ctrl.ApplyStyleSheetSkin(CType(Me, System.Web.UI.Page))
+        __ctrl.ApplyStyleSheetSkin(Me)
 
         __ctrl.ID = "ActiveDirectoryOptionsPage"
 
@@ -655,7 +655,7 @@ Partial Public Class admin_passwordresetportal_systemsettings_default_aspx
         __ctrl = New Global.System.Web.UI.WebControls.Label
 
         Me.Label2 = __ctrl
-        __ctrl.ApplyStyleSheetSkin(CType(Me, System.Web.UI.Page))
+        __ctrl.ApplyStyleSheetSkin(Me)
 
         __ctrl.ID = "Label2"
 
@@ -700,7 +700,7 @@ Partial Public Class admin_passwordresetportal_systemsettings_default_aspx
         __ctrl = New Global.System.Web.UI.WebControls.TextBox
 
         Me.APIKey = __ctrl
-        __ctrl.ApplyStyleSheetSkin(CType(Me, System.Web.UI.Page))
+        __ctrl.ApplyStyleSheetSkin(Me)
 
         __ctrl.ID = "APIKey"
 
@@ -761,7 +761,7 @@ Partial Public Class admin_passwordresetportal_systemsettings_default_aspx
         __ctrl = New Global.System.Web.UI.WebControls.LinkButton
 
         Me.GenerateNewKeyButton = __ctrl
-        __ctrl.ApplyStyleSheetSkin(CType(Me, System.Web.UI.Page))
+        __ctrl.ApplyStyleSheetSkin(Me)
 
         __ctrl.ID = "GenerateNewKeyButton"
 
@@ -812,7 +812,7 @@ Partial Public Class admin_passwordresetportal_systemsettings_default_aspx
         __ctrl = New Global.Telerik.Web.UI.RadPageView
 
         Me.APIKeyPage = __ctrl
-        __ctrl.ApplyStyleSheetSkin(CType(Me, System.Web.UI.Page))
+        __ctrl.ApplyStyleSheetSkin(Me)
 
         __ctrl.ID = "APIKeyPage"
 
@@ -914,7 +914,7 @@ Partial Public Class admin_passwordresetportal_systemsettings_default_aspx
         Dim __ctrl0 As Global.Telerik.Web.UI.RadComboBoxItem
         __ctrl0 = New Global.Telerik.Web.UI.RadComboBoxItem
 
-        CType(__ctrl0, Global.System.Web.UI.Control).ApplyStyleSheetSkin(CType(Me, System.Web.UI.Page))
+        __ctrl0.ApplyStyleSheetSkin(Me)
 
         __ctrl0.Text = "Blue"
 
@@ -938,7 +938,7 @@ Partial Public Class admin_passwordresetportal_systemsettings_default_aspx
         Dim __ctrl0 As Global.Telerik.Web.UI.RadComboBoxItem
         __ctrl0 = New Global.Telerik.Web.UI.RadComboBoxItem
 
-        CType(__ctrl0, Global.System.Web.UI.Control).ApplyStyleSheetSkin(CType(Me, System.Web.UI.Page))
+        __ctrl0.ApplyStyleSheetSkin(Me)
 
         __ctrl0.Text = "Cyan"
 
@@ -962,7 +962,7 @@ Partial Public Class admin_passwordresetportal_systemsettings_default_aspx
         Dim __ctrl0 As Global.Telerik.Web.UI.RadComboBoxItem
         __ctrl0 = New Global.Telerik.Web.UI.RadComboBoxItem
 
-        CType(__ctrl0, Global.System.Web.UI.Control).ApplyStyleSheetSkin(CType(Me, System.Web.UI.Page))
+        __ctrl0.ApplyStyleSheetSkin(Me)
 
         __ctrl0.Text = "Dark Cyan"
 
@@ -986,7 +986,7 @@ Partial Public Class admin_passwordresetportal_systemsettings_default_aspx
         Dim __ctrl0 As Global.Telerik.Web.UI.RadComboBoxItem
         __ctrl0 = New Global.Telerik.Web.UI.RadComboBoxItem
 
-        CType(__ctrl0, Global.System.Web.UI.Control).ApplyStyleSheetSkin(CType(Me, System.Web.UI.Page))
+        __ctrl0.ApplyStyleSheetSkin(Me)
 
         __ctrl0.Text = "Dark Green"
 
@@ -1010,7 +1010,7 @@ Partial Public Class admin_passwordresetportal_systemsettings_default_aspx
         Dim __ctrl0 As Global.Telerik.Web.UI.RadComboBoxItem
         __ctrl0 = New Global.Telerik.Web.UI.RadComboBoxItem
 
-        CType(__ctrl0, Global.System.Web.UI.Control).ApplyStyleSheetSkin(CType(Me, System.Web.UI.Page))
+        __ctrl0.ApplyStyleSheetSkin(Me)
 
         __ctrl0.Text = "Deep Orange"
 
@@ -1034,7 +1034,7 @@ Partial Public Class admin_passwordresetportal_systemsettings_default_aspx
         Dim __ctrl0 As Global.Telerik.Web.UI.RadComboBoxItem
         __ctrl0 = New Global.Telerik.Web.UI.RadComboBoxItem
 
-        CType(__ctrl0, Global.System.Web.UI.Control).ApplyStyleSheetSkin(CType(Me, System.Web.UI.Page))
+        __ctrl0.ApplyStyleSheetSkin(Me)
 
         __ctrl0.Text = "Gray"
 

@@ -60,7 +60,7 @@ Partial Public Class admin_passwordresetportal_systemsettings_default_aspx
         ctrl.ApplyStyleSheetSkin(Me)
         ctrl.ID = "ProxyServerPage"
         Dim literal270 As System.Web.UI.LiteralControl = Me.__BuildControl__control270()
-        Dim parser As System.Web.UI.IParserAccessor = CType(ctrl, System.Web.UI.IParserAccessor)
+        Dim parser As System.Web.UI.IParserAccessor = ctrl
         parser.AddParsedSubObject(literal270)
         Dim serverBox As System.Web.UI.WebControls.TextBox = Me.__BuildControlSyslogServer()
         parser.AddParsedSubObject(serverBox)
@@ -107,7 +107,7 @@ Partial Public Class admin_passwordresetportal_systemsettings_default_aspx
         ctrl.Width = New System.Web.UI.WebControls.Unit(993.0R, System.Web.UI.WebControls.UnitType.Pixel)
         ctrl.CssClass = "multiPage"
         Dim literal27 As System.Web.UI.LiteralControl = Me.__BuildControl__control27()
-        Dim parser As System.Web.UI.IParserAccessor = CType(ctrl, System.Web.UI.IParserAccessor)
+        Dim parser As System.Web.UI.IParserAccessor = ctrl
         parser.AddParsedSubObject(literal27)
         Dim activeDirectoryPage As Telerik.Web.UI.RadPageView = Me.__BuildControlActiveDirectoryOptionsPage()
         parser.AddParsedSubObject(activeDirectoryPage)
@@ -165,7 +165,7 @@ Partial Public Class admin_passwordresetportal_systemsettings_default_aspx
         ctrl.CausesValidation = False
         ctrl.OnClientClick = "return checkPageValid()"
         Dim literal282 As System.Web.UI.LiteralControl = Me.__BuildControl__control282()
-        Dim parser As System.Web.UI.IParserAccessor = CType(ctrl, System.Web.UI.IParserAccessor)
+        Dim parser As System.Web.UI.IParserAccessor = ctrl
         parser.AddParsedSubObject(literal282)
         Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 58063, 152, False})
         Return ctrl
@@ -194,7 +194,7 @@ Partial Public Class admin_passwordresetportal_systemsettings_default_aspx
         ctrl.CssClass = "stLink2"
         ctrl.OnClientClick = "return checkPageValid()"
         Dim literal284 As System.Web.UI.LiteralControl = Me.__BuildControl__control284()
-        Dim parser As System.Web.UI.IParserAccessor = CType(ctrl, System.Web.UI.IParserAccessor)
+        Dim parser As System.Web.UI.IParserAccessor = ctrl
         parser.AddParsedSubObject(literal284)
         Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 58225, 140, False})
         Return ctrl
@@ -279,7 +279,7 @@ Partial Public Class admin_passwordresetportal_systemsettings_default_aspx
         ctrl.Height = size
         ctrl.CssClass = "mainPanel"
         Dim literal16 As System.Web.UI.LiteralControl = Me.__BuildControl__control16()
-        Dim parser As System.Web.UI.IParserAccessor = CType(ctrl, System.Web.UI.IParserAccessor)
+        Dim parser As System.Web.UI.IParserAccessor = ctrl
         parser.AddParsedSubObject(literal16)
         Dim headerImage As System.Web.UI.WebControls.Image = Me.__BuildControlImage2()
         parser.AddParsedSubObject(headerImage)
@@ -387,7 +387,7 @@ Partial Public Class admin_passwordresetportal_systemsettings_default_aspx
         Me.form1 = ctrl
         ctrl.ID = "form1"
         Dim literal8 As System.Web.UI.LiteralControl = Me.__BuildControl__control8()
-        Dim parser As System.Web.UI.IParserAccessor = CType(ctrl, System.Web.UI.IParserAccessor)
+        Dim parser As System.Web.UI.IParserAccessor = ctrl
         parser.AddParsedSubObject(literal8)
         Dim scriptManager As Telerik.Web.UI.RadScriptManager = Me.__BuildControlRadScriptManager1()
         parser.AddParsedSubObject(scriptManager)

@@ -6,12 +6,6 @@ Imports System.Collections.Specialized
 Imports System.Web.UI
 Imports System.Web.UI.WebControls
 
-Namespace Telerik.Web
-    Public Class StronglyTypedStateManagedCollection(Of T)
-        Inherits Collection(Of T)
-    End Class
-End Namespace
-
 Namespace Telerik.Web.UI
     Public Enum EditorToolbarMode
         Floating = 1
@@ -35,7 +29,7 @@ Namespace Telerik.Web.UI
     End Class
 
     Public Class EditorToolGroupCollection
-        Inherits StronglyTypedStateManagedCollection(Of EditorToolGroup)
+        Inherits Collection(Of EditorToolGroup)
     End Class
 
     Public Class EditorCssFile
@@ -43,7 +37,7 @@ Namespace Telerik.Web.UI
     End Class
 
     Public Class EditorCssFileCollection
-        Inherits StronglyTypedStateManagedCollection(Of EditorCssFile)
+        Inherits Collection(Of EditorCssFile)
     End Class
 
     Public Class RadEditor
