@@ -249,9 +249,9 @@ Partial Public Class admin_passwordresetportal_systemsettings_default_aspx
         __ctrl.NewLineBr = true
         __ctrl.Height = New System.Web.UI.WebControls.Unit(355, System.Web.UI.WebControls.UnitType.Pixel)
         __ctrl.ToolsFile = "~/App_Data/RadEditorToolbarBasic.xml"
-        __ctrl.ToolbarMode = CType(1,Telerik.Web.UI.EditorToolbarMode)
+        __ctrl.ToolbarMode = Telerik.Web.UI.EditorToolbarMode.Floating
         __ctrl.StripFormattingOnPaste = CType(512,Telerik.Web.UI.EditorStripFormattingOptions)
-        __ctrl.EditModes = CType(System.Enum.ToObject(GetType(Telerik.Web.UI.EditModes), 5),Telerik.Web.UI.EditModes)
+        __ctrl.EditModes = Telerik.Web.UI.EditModes.Design Or Telerik.Web.UI.EditModes.Preview
         __ctrl.ContentFilters = CType(98947,Telerik.Web.UI.EditorFilters)
         CType(__ctrl,System.Web.UI.IAttributeAccessor).SetAttribute("style", "padding: 0px; margin: 0px;")
         Me.__BuildControl__control264(__ctrl.Tools)
